@@ -39,6 +39,6 @@ Public Class Form2
         Next
 
         frm_soom.Show()
-        Me.Hide()
+        Me.Close()
     End Sub
 End Class
