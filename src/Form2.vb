@@ -41,4 +41,9 @@ Public Class Form2
         frm_soom.Show()
         Me.Close()
     End Sub
+
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        Form1.ShowDialog()
+        Me.Close()
+    End Sub
 End Class
