@@ -3,6 +3,10 @@ Public Class MainWindowTests
     <Fact>
     Sub Start_ShowsTitleAndAsksForAList()
         Dim main = Fresh(Nothing)
+        Dim app = Global.superSoom.My.MyProject.Application
+        Dim hidden = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        app.GetType().GetMethod("OnCreateMainForm", hidden).Invoke(app, Nothing)
+        Assert.Same(main, app.GetType().GetProperty("MainForm", hidden).GetValue(app))
         Assert.Equal(g_pro, main.Text)
         Assert.Equal("กดปุ่มเพื่อเพิ่มรายการ", main.Label1.Text)
     End Sub
