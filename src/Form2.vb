@@ -7,7 +7,7 @@ Public Class Form2
         Me.CheckedListBox1.Items.Clear()
         For Each f As String In get_files
             If IO.File.Exists(f) Then
-                Me.CheckedListBox1.Items.Add(IO.Path.GetFileName(f).Replace(".txt", ""))
+                Me.CheckedListBox1.Items.Add(IO.Path.GetFileNameWithoutExtension(f))
             End If
         Next
     End Sub

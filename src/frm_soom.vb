@@ -15,6 +15,8 @@ Public Class frm_soom
             Label1.Font = New Font(Label1.Font.Name, 20, Label1.Font.Style)
             Label1.Text = "กดปุ่มเพื่อเพิ่มรายการ"
             lbl_itemCount.Text = ""
+            ListBox1.Items.Clear()
+            ListBox2.Items.Clear()
             Exit Function
         End If
 

@@ -21,7 +21,7 @@ Public Class EntryFormTests
     End Sub
 
     <Fact>
-    Sub EditList_ShowsTheList_CloseKeepsIt_BlankLinesAskAgain()
+    Sub EditList_ShowsTheList_CloseKeepsIt_EmptyClearsIt_BlankLinesAskAgain()
         Dim main = Fresh("ก" & vbCrLf & "ข")
         Dim shown() As String = Nothing
         Answer(Sub(f)
@@ -34,6 +34,12 @@ Public Class EntryFormTests
         Assert.Equal({"ก", "ข"}, shown)
         Assert.Equal("ก" & vbCrLf & "ข", _member_name)
         Assert.Equal(2, main.ListBox1.Items.Count)
+
+        Answer(Sub(f) TypeAndOk(f))
+        main.Button1.PerformClick()
+        Assert.Equal("กดปุ่มเพื่อเพิ่มรายการ", main.Label1.Text)
+        Assert.Equal(0, main.ListBox1.Items.Count)
+        Assert.Equal(0, main.ListBox2.Items.Count)
 
         Answer(Sub(f) TypeAndOk(f, " ", ""))
         main.Button1.PerformClick()
