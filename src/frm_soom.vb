@@ -117,7 +117,6 @@ Public Class frm_soom
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         Dim r As Random
         Dim N_read As Integer
-        Dim b As Integer = ListBox1.Items.Count
         G += 1
         r = New Random
         ' Runs r.Next(0, j) + 1 times and keeps only the last pick; when j is 0 it runs exactly
